@@ -1,0 +1,2 @@
+Public Class CTriSelect
+End Class

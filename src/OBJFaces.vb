@@ -1,0 +1,2 @@
+Public Class OBJFaces
+End Class

@@ -1,0 +1,2 @@
+Public Class OBJPoints
+End Class

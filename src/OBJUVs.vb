@@ -1,0 +1,2 @@
+Public Class OBJUVs
+End Class

@@ -1,0 +1,2 @@
+Public Class Polygon3D
+End Class

@@ -1,0 +1,2 @@
+Public Class PolygonCollision
+End Class

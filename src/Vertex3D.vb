@@ -1,0 +1,2 @@
+Public Class Vertex3D
+End Class

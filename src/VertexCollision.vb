@@ -1,0 +1,2 @@
+Public Class VertexCollision
+End Class

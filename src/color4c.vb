@@ -1,0 +1,2 @@
+Public Class color4c
+End Class

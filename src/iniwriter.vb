@@ -1,0 +1,2 @@
+Public Class iniwriter
+End Class
