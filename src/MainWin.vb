@@ -1,6 +1,8 @@
 Option Compare Text
 
 Imports Tao.OpenGl
+Imports Tao.DevIl
+Imports Tao.FreeGlut
 Imports System.Math
 Imports System.Threading
 Imports System.GC
